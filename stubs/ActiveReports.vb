@@ -284,7 +284,7 @@ Namespace DataDynamics.ActiveReports
             bmp.SetResolution(dpi, dpi)
             Using g As Graphics = Graphics.FromImage(bmp), sf As New StringFormat(StringFormatFlags.NoWrap)
                 g.Clear(Color.White)
-                g.PageUnit = GraphicsUnit.Millimeter
+                g.ScaleTransform(dpi / 25.4F, dpi / 25.4F)
                 g.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
                 sf.LineAlignment = StringAlignment.Center
                 For Each item As PageItem In Pages(index).Items
@@ -299,7 +299,7 @@ Namespace DataDynamics.ActiveReports
                         End Using
                     Else
                         sf.Alignment = item.Alignment
-                        Using f As New Font(FontName, item.FontSize)
+                        Using f As New Font(FontName, item.FontSize * 25.4F / 72, GraphicsUnit.Pixel)
                             g.DrawString(item.Text, f, Brushes.Black, r, sf)
                         End Using
                     End If
