@@ -1,5 +1,3 @@
-Imports System.Configuration
-
 Public Class Frmプリント範囲
 
     'ファンクションキーの定数

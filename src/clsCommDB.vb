@@ -1,6 +1,3 @@
-Imports System.Configuration
-Imports System.Text
-
 Namespace clsCommDB
 
     ''' <summary>

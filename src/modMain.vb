@@ -1,5 +1,3 @@
-Imports System.Configuration
-
 ''' <summary>
 ''' The program's globals and its start.
 ''' </summary>

@@ -2,9 +2,6 @@
 ' serves. It is not a renderer: it reads a plain layout file, raises the report's events, lays the
 ' sections out on pages and draws them (texts, lines, back colours) with System.Drawing. A printer
 ' cannot be had here, so Print writes the document as a PDF into a spool folder instead.
-Imports System.Collections.ObjectModel
-Imports System.IO
-Imports System.Xml.Linq
 
 Namespace DataDynamics.ActiveReports
 

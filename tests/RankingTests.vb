@@ -1,5 +1,3 @@
-Imports System.Text
-
 ''' <summary>The condition screen, the ranking screen and its keys F1, F8.</summary>
 Public Class RankingTests
     Inherits ScreenDriver
