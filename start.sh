@@ -2,6 +2,7 @@
 # Builds and starts SK5122 under Mono, on Xvfb where no display is set.
 set -e
 cd "$(dirname "$0")"
+export FONTCONFIG_FILE="$PWD/fonts.conf"
 dotnet build src/SK5122.vbproj -nologo -v q
 cd src/bin/Debug/net48
 export MONO_IOMAP=all

@@ -40,6 +40,21 @@ Public Class RankingTests
     End Sub
 
     <Fact>
+    Public Sub The_grids_show_the_figures_whole_in_the_font_the_screen_names()
+        Dim lstCut As New List(Of String)
+        OnRanking(Sub(rank)
+                      For Each dgv As DataGridView In {rank.dgvTotal, rank.dgvMAIN}
+                          For Each cell As DataGridViewCell In dgv.Rows(0).Cells
+                              ' Mono draws the text within the cell less its 1-pixel border, else cuts it with "...".
+                              If cell.Visible AndAlso TextRenderer.MeasureText(CStr(cell.FormattedValue), cell.InheritedStyle.Font).Width >= cell.OwningColumn.Width Then lstCut.Add(dgv.Name & ":" & CStr(cell.FormattedValue))
+                          Next
+                      Next
+                      Press(rank, 1)
+                  End Sub)
+        Assert.Empty(lstCut)
+    End Sub
+
+    <Fact>
     Public Sub A_disabled_key_raises_nothing()
         Dim lstKeys As New List(Of Integer)
         OnRanking(Sub(rank)
