@@ -388,7 +388,7 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
                 strRecode = strRecode & Format(CDec(drD.Item("SO_HI")), "0.0") & ","
                 strRecode = strRecode & Format(CDec(drD.Item("S_UKEI")), "0") & ","
                 strRecode = strRecode & Format(CDec(drD.Item("SI_HI")), "0.0") & ","
-                strRecode = strRecode & Format(CDec(drD.Item("Z_DKEI")), "0") & ","
+                strRecode = strRecode & Format(CDec(drD.Item("Z_UKEI")), "0") & ","
                 strRecode = strRecode & Format(CDec(drD.Item("Z_HI")), "0.0") & ","
                 strRecode = strRecode & Format(CDec(drD.Item("U_OFF")), "0") & ","
                 strRecode = strRecode & Format(CDec(drD.Item("R_HI")), "0.0") & ","

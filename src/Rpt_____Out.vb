@@ -249,7 +249,7 @@ Public Class Rptバイヤー_Out
             Fields("SO_HI").Value = Strings.Format(CDec(RowM("SO_HI")), "#0.0")
             Fields("S_UKEI").Value = Strings.Format(CDec(RowM("S_UKEI")), "#,##0")
             Fields("SI_HI").Value = Strings.Format(CDec(RowM("SI_HI")), "#0.0")
-            Fields("Z_UKEI").Value = Strings.Format(CDec(RowM("Z_DKEI")), "#,##0")
+            Fields("Z_UKEI").Value = Strings.Format(CDec(RowM("Z_UKEI")), "#,##0")
             Fields("Z_HI").Value = Strings.Format(CDec(RowM("Z_HI")), "#0.0")
             Fields("U_OFF").Value = Strings.Format(CDec(RowM("U_OFF")), "#,##0")
             Fields("R_HI").Value = Strings.Format(CDec(RowM("R_HI")), "#0.0")

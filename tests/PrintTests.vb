@@ -43,7 +43,7 @@ Public Class PrintTests
             Assert.Contains(strText, strPage1)
         Next
         ' The totals under the header, then the buyers, formatted.
-        For Each strText In {"合計", "18,930,000", "27,400,000", "10.7", "101", "佐藤 健一", "4,680,000", "24.7", "3,355,000"}
+        For Each strText In {"合計", "18,930,000", "27,400,000", "10.7", "101", "佐藤 健一", "4,680,000", "24.7", "6,100,000"}
             Assert.Contains(strText, strPage1)
         Next
         Assert.Contains("2", lstPages(1))

@@ -84,7 +84,7 @@ Public Class RankingTests
         Assert.Equal("", strLines(1))
         Assert.Equal("バイヤー,担当名称,実売高,構成比,粗利高,構成比,仕入高,構成比,在庫高,構成比,ロス高,構成比,オフ率,粗利率,在庫回,消化率,", strLines(2))
         Assert.Equal(",合計,18930000,,6320000,,18250000,,27400000,,266000,,10.7,33.4,0.8,71.2,", strLines(3))
-        Assert.Equal("101,佐藤 健一,4680000,24.7,1650000,26.1,4300000,23.6,3355000,22.3,52000,19.5,10.0,35.3,0.9,69.0,", strLines(4))
+        Assert.Equal("101,佐藤 健一,4680000,24.7,1650000,26.1,4300000,23.6,6100000,22.3,52000,19.5,10.0,35.3,0.9,69.0,", strLines(4))
         Assert.StartsWith("108,中村 恵,", strLines(11))
         Assert.Equal(13, strLines.Length)
         Assert.Equal(strSub, gstrIniCSV_WRITE_PATHLast)
