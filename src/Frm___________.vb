@@ -133,6 +133,7 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
                 ' print, 3 for PDF.
                 gintPrintType = 1
                 FrmRptPrint.ShowDialog()
+                FrmRptPrint.Dispose()
                 FrmRptPrint = Nothing
             
             Case F即印刷  'F6:即印刷
@@ -147,6 +148,7 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
                 CntFP.Refresh()
                 gintPrintType = 2
                 FrmRptPrint.ShowDialog()
+                FrmRptPrint.Dispose()
                 FrmRptPrint = Nothing
 
                 objClsCommDB = gobjCommDB
@@ -170,6 +172,7 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
                 If intret = 0 Then
                     gintPrintType = 3
                     FrmRptPrint.ShowDialog()
+                    FrmRptPrint.Dispose()
                     FrmRptPrint = Nothing
                 End If
 
@@ -239,8 +242,8 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
         Select Case intrc
 
             Case 0  'OK
-                ' Rows are written only after the header and title lines succeed. A failed header
-                ' write shows message 20 in a box instead.
+                ' Rows are written only after the header and title lines succeed. A failed write
+                ' shows message 20 in a box instead.
                 If fncCSV_Write_Head() = True Then
                     If fncCSV_Write_Item() = True Then
                         Dim objClsCommDB2 As clsCommDB.mclsCommDB
@@ -408,6 +411,12 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
             Next
         Else
             fncCSV_Write_Item = False
+        End If
+
+        If fncCSV_Write_Item = False Then
+            If gobjCommDB.FncGET_MSG(20, 20) = True Then
+                MsgBox(gobjCommDB.mstrMsg_1)
+            End If
         End If
 
     End Function
