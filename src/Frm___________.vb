@@ -213,7 +213,7 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
         Dim strMsg As String
         Dim objClsCommDB As clsCommDB.mclsCommDB
 
-        strHeadTitle = gFrmｱｲﾃﾑ別ﾍﾞｽﾄ品番.CntHP.mcntHP_NAME(0)
+        strHeadTitle = CntHP.mcntHP_NAME(0)
 
         objClsCommDB = gobjCommDB
         If objClsCommDB.FncGET_MSG(26, 26) = True Then
@@ -433,7 +433,7 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
         Dim strMsg As String
         Dim objClsCommDB As clsCommDB.mclsCommDB
 
-        strHeadTitle = gFrmｱｲﾃﾑ別ﾍﾞｽﾄ品番.CntHP.mcntHP_NAME(0)
+        strHeadTitle = CntHP.mcntHP_NAME(0)
 
         gobjCommDB.mstrCSV_Write_Title = strHeadTitle & "ＰＤＦ書出し"
 
