@@ -105,8 +105,8 @@ Public Class Frmプリント範囲
         CntFP.mcntFPstrMsg = ""
         CntFP.cntsubFP_Disp(5)
 
-        gFrmｱｲﾃﾑ別ﾍﾞｽﾄ品番 = New Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
-        gFrmｱｲﾃﾑ別ﾍﾞｽﾄ品番.ShowDialog()
+        gFrmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ = New Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
+        gFrmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ.ShowDialog()
 
     End Sub
 

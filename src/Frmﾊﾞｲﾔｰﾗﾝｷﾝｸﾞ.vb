@@ -11,7 +11,7 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
     ''' <summary>
     ''' KeyPreview is on, so F-keys reach this handler even while a grid has focus.
     ''' </summary>
-    Private Sub Frmｱｲﾃﾑ別ﾍﾞｽﾄ品番_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         
         Select Case e.KeyCode
 
@@ -27,7 +27,7 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
 
     End Sub
     
-    Private Sub Frmｱｲﾃﾑ別ﾍﾞｽﾄ品番_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim prevEnterKeyOff(0) As GrapeCity.Win.ElTabelle.MKeyAction
 
@@ -42,7 +42,7 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
 
     End Sub
     
-    Private Sub Frmｱｲﾃﾑ別ﾍﾞｽﾄ品番_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         
         '画面タイトルの設定
         Me.Text = gstrPGMID & Space(1) & gHeaderTitle
@@ -168,7 +168,7 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
                 CntFP.cntsubFP_Disp(5)
                 ' The print form opens only when the save step returns 0. Cancel (1), a bad file
                 ' entry (2) and any other status leave only the panel message.
-                intret = subPDFアイテム_Out()
+                intret = subPDFバイヤー_Out()
                 If intret = 0 Then
                     gintPrintType = 3
                     FrmRptPrint.ShowDialog()
@@ -177,7 +177,7 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
                 End If
 
             Case FＣＳＶ
-                subCSVアイテム書出処理()
+                subCSVバイヤー書出処理()
                 CntFP.mcntFPstrMsg = ""
                 CntFP.cntsubFP_Disp(5)
             
@@ -206,7 +206,7 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
     ''' Asks for a CSV file name, then writes a header line, a title line, the totals row and one
     ''' line per buyer.
     ''' </summary>
-    Private Sub subCSVアイテム書出処理()
+    Private Sub subCSVバイヤー書出処理()
 
         Dim strHeadTitle As String
         Dim intrc As Integer
@@ -426,7 +426,7 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
     ''' Only asks for the PDF file name and returns the raw status. The caller decides whether to
     ''' print.
     ''' </summary>
-    Private Function subPDFアイテム_Out() As Integer
+    Private Function subPDFバイヤー_Out() As Integer
         '呼出し元ではちゃんとメッセージ等の対応を組んでください。
         Dim strHeadTitle As String
         Dim intrc As Integer
@@ -487,7 +487,7 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
         End Select
 
         ' Returns 0 only when a file was chosen. The caller's print step depends on this.
-        subPDFアイテム_Out = intrc
+        subPDFバイヤー_Out = intrc
 
     End Function
 

@@ -187,7 +187,7 @@ Public Class Rptバイヤー_Out
         Me.Label21 = CType(Me.Detail.Controls(15), DataDynamics.ActiveReports.Label)
     End Sub
 
-    Private Sub Rptアイテム_Out_DataInitialize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DataInitialize
+    Private Sub Rptバイヤー_Out_DataInitialize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DataInitialize
         Fields.Add("PGMID")
         Fields.Add("VER")
         Fields.Add("SEQ")
@@ -210,7 +210,7 @@ Public Class Rptバイヤー_Out
         Fields.Add("U_SORIR")
         Fields.Add("KAITEN")
         Fields.Add("SYOUKA")
-        Fields("TITLE").Value = gFrmｱｲﾃﾑ別ﾍﾞｽﾄ品番.CntHP.mcntHP_NAME(0)
+        Fields("TITLE").Value = gFrmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ.CntHP.mcntHP_NAME(0)
         '----------------------------------------
         '　参照設定を行っているフォーム固有の値
         '----------------------------------------
@@ -228,7 +228,7 @@ Public Class Rptバイヤー_Out
 
     End Sub
 
-    Private Sub Rptアイテム_Out2_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles MyBase.FetchData
+    Private Sub Rptバイヤー_Out_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles MyBase.FetchData
         Dim k As Integer
 
         Dim setval(0) As Object

@@ -31,7 +31,7 @@ Module modMain
     Public gstrVER As String
 
     Public gFrmプリント範囲 As Frmプリント範囲
-    Public gFrmｱｲﾃﾑ別ﾍﾞｽﾄ品番 As Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
+    Public gFrmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ As Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
     Public gobjCommDB As clsCommDB.mclsCommDB
     Public gcntFP As cntFkeyPanel.cntFkeyPanel
 

@@ -9,7 +9,7 @@ Public Class RankingTests
 
         Press(gFrmプリント範囲, 12)
 
-        Assert.Null(gFrmｱｲﾃﾑ別ﾍﾞｽﾄ品番)
+        Assert.Null(gFrmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ)
         gobjCommDB.FncGET_MSG(30, 30)
         Assert.Equal({gobjCommDB.mstrMsg_1}, lstMsg.ToArray())
     End Sub
@@ -30,7 +30,7 @@ Public Class RankingTests
                       GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rank, {New KeyEventArgs(Keys.F1)})
                   End Sub)
 
-        Assert.False(gFrmｱｲﾃﾑ別ﾍﾞｽﾄ品番.Visible)
+        Assert.False(gFrmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ.Visible)
         Assert.Equal("SK5122 バイヤーランキング", strTitle)
         Assert.Equal("バイヤーランキング|本店|" & Format(Now, "yyyy/MM/dd") & "|||||||", strNames)
         Dim decSORI As Decimal() = gdtbMain.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("U_SORI"))).ToArray()

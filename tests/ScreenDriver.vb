@@ -13,7 +13,7 @@ Public MustInherit Class ScreenDriver
         Environment.SetEnvironmentVariable("REPORT_SPOOL", Path.Combine(mstrFolder, "spool"))
         sub初期処理()
         gstrIniCSV_WRITE_PATHLast = mstrFolder
-        gFrmｱｲﾃﾑ別ﾍﾞｽﾄ品番 = Nothing
+        gFrmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ = Nothing
         gcntFP = Nothing
         gFrmプリント範囲.Show()
         gFrmプリント範囲.txt季節From.Text = "1"
