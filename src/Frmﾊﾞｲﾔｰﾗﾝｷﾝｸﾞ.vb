@@ -29,8 +29,6 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
     
     Private Sub Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim prevEnterKeyOff(0) As GrapeCity.Win.ElTabelle.MKeyAction
-
         ' The wait cursor set here is reset at the end of the Shown handler.
         Me.Cursor = Cursors.WaitCursor
         
@@ -119,7 +117,6 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
 
         Dim FrmRptPrint As New mFrmRptPrint
         Dim intret As Integer
-        Dim objClsCommDB As clsCommDB.mclsCommDB
 
         Me.Cursor = Cursors.WaitCursor
         
@@ -137,11 +134,9 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
                 FrmRptPrint = Nothing
             
             Case F即印刷  'F6:即印刷
-                objClsCommDB = gobjCommDB
-                If objClsCommDB.FncGET_MSG(24, 24) = True Then
-                    CntFP.mcntFPstrMsg = objClsCommDB.mstrMsg_1
+                If gobjCommDB.FncGET_MSG(24, 24) = True Then
+                    CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
-                objClsCommDB = Nothing
                 CntFP.cntsubFP_Disp(5)
                 ' The panel is repainted here so the message shows before ShowDialog blocks this
                 ' form.
@@ -151,20 +146,16 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
                 FrmRptPrint.Dispose()
                 FrmRptPrint = Nothing
 
-                objClsCommDB = gobjCommDB
-                If objClsCommDB.FncGET_MSG(25, 25) = True Then
-                    CntFP.mcntFPstrMsg = objClsCommDB.mstrMsg_1
+                If gobjCommDB.FncGET_MSG(25, 25) = True Then
+                    CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
-                objClsCommDB = Nothing
                 CntFP.cntsubFP_Disp(5)
                 CntFP.Refresh()
 
             Case FＰＤＦ
-                objClsCommDB = gobjCommDB
-                If objClsCommDB.FncGET_MSG(28, 28) = True Then
-                    CntFP.mcntFPstrMsg = objClsCommDB.mstrMsg_1
+                If gobjCommDB.FncGET_MSG(28, 28) = True Then
+                    CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
-                objClsCommDB = Nothing
                 CntFP.cntsubFP_Disp(5)
                 ' The print form opens only when the save step returns 0. Cancel (1), a bad file
                 ' entry (2) and any other status leave only the panel message.
@@ -210,16 +201,12 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
 
         Dim strHeadTitle As String
         Dim intrc As Integer
-        Dim strMsg As String
-        Dim objClsCommDB As clsCommDB.mclsCommDB
 
         strHeadTitle = CntHP.mcntHP_NAME(0)
 
-        objClsCommDB = gobjCommDB
-        If objClsCommDB.FncGET_MSG(26, 26) = True Then
-            CntFP.mcntFPstrMsg = objClsCommDB.mstrMsg_1
+        If gobjCommDB.FncGET_MSG(26, 26) = True Then
+            CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
         End If
-        objClsCommDB = Nothing
         CntFP.cntsubFP_Disp(5)
 
         gobjCommDB.mstrCSV_Write_Title = strHeadTitle & "ＣＳＶ書出し"
@@ -237,7 +224,6 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
         ' Afterwards the status is 0 OK, 1 cancel, 2 bad file entry, anything else failed.
         gobjCommDB.pfcCSV_Write_Main()
 
-        strMsg = gobjCommDB.mstrCSV_Write_File_Name
         intrc = gobjCommDB.mintCSV_Write_Status
         Select Case intrc
 
@@ -246,12 +232,9 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
                 ' shows message 20 in a box instead.
                 If fncCSV_Write_Head() = True Then
                     If fncCSV_Write_Item() = True Then
-                        Dim objClsCommDB2 As clsCommDB.mclsCommDB
-                        objClsCommDB2 = gobjCommDB
-                        If objClsCommDB2.FncGET_MSG(27, 27) = True Then
-                            CntFP.mcntFPstrMsg = objClsCommDB2.mstrMsg_1
+                        If gobjCommDB.FncGET_MSG(27, 27) = True Then
+                            CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                         End If
-                        objClsCommDB2 = Nothing
                         CntFP.cntsubFP_Disp(5)
                         ' The chosen folder is kept only after every line is written, and it is
                         ' reused when gintIniCSV_WRITE_Last is 1.
@@ -259,29 +242,20 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
                     End If
                 End If
             Case 1  'Cancel
-                Dim objClsCommDB2 As clsCommDB.mclsCommDB
-                objClsCommDB2 = gobjCommDB
-                If objClsCommDB2.FncGET_MSG(21, 21) = True Then
-                    CntFP.mcntFPstrMsg = objClsCommDB2.mstrMsg_1
+                If gobjCommDB.FncGET_MSG(21, 21) = True Then
+                    CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
                 CntFP.cntsubFP_Disp(5)
-                objClsCommDB2 = Nothing
             Case 2  'ファイル指定不備
-                Dim objClsCommDB2 As clsCommDB.mclsCommDB
-                objClsCommDB2 = gobjCommDB
-                If objClsCommDB2.FncGET_MSG(22, 22) = True Then
-                    CntFP.mcntFPstrMsg = objClsCommDB2.mstrMsg_1
+                If gobjCommDB.FncGET_MSG(22, 22) = True Then
+                    CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
                 CntFP.cntsubFP_Disp(5)
-                objClsCommDB2 = Nothing
             Case Else   'NG
-                Dim objClsCommDB2 As clsCommDB.mclsCommDB
-                objClsCommDB2 = gobjCommDB
-                If objClsCommDB2.FncGET_MSG(20, 20) = True Then
-                    CntFP.mcntFPstrMsg = objClsCommDB2.mstrMsg_1
+                If gobjCommDB.FncGET_MSG(20, 20) = True Then
+                    CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
                 CntFP.cntsubFP_Disp(5)
-                objClsCommDB2 = Nothing
         End Select
 
     End Sub
@@ -301,12 +275,9 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
         End If
 
         If fncCSV_Write_Head = False Then
-            Dim objClsCommDB As clsCommDB.mclsCommDB
-            objClsCommDB = gobjCommDB
-            If objClsCommDB.FncGET_MSG(20, 20) = True Then
-                MsgBox(objClsCommDB.mstrMsg_1)
+            If gobjCommDB.FncGET_MSG(20, 20) = True Then
+                MsgBox(gobjCommDB.mstrMsg_1)
             End If
-            objClsCommDB = Nothing
         End If
 
     End Function
@@ -430,8 +401,6 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
         '呼出し元ではちゃんとメッセージ等の対応を組んでください。
         Dim strHeadTitle As String
         Dim intrc As Integer
-        Dim strMsg As String
-        Dim objClsCommDB As clsCommDB.mclsCommDB
 
         strHeadTitle = CntHP.mcntHP_NAME(0)
 
@@ -448,42 +417,30 @@ Public Class Frmﾊﾞｲﾔｰﾗﾝｷﾝｸﾞ
         gobjCommDB.mstrCSV_Write_Filter_Chk = ".PDF"
 
         gobjCommDB.pfcCSV_Write_Main()
-        strMsg = gobjCommDB.mstrCSV_Write_File_Name
         intrc = gobjCommDB.mintCSV_Write_Status
         Select Case intrc
 
             Case 0  'OK
-                objClsCommDB = gobjCommDB
-                If objClsCommDB.FncGET_MSG(29, 29) = True Then
-                    CntFP.mcntFPstrMsg = objClsCommDB.mstrMsg_1
+                If gobjCommDB.FncGET_MSG(29, 29) = True Then
+                    CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
-                objClsCommDB = Nothing
                 CntFP.cntsubFP_Disp(5)
 
             Case 1  'Cancel
-                Dim objClsCommDB2 As clsCommDB.mclsCommDB
-                objClsCommDB2 = gobjCommDB
-                If objClsCommDB2.FncGET_MSG(21, 21) = True Then
-                    CntFP.mcntFPstrMsg = objClsCommDB2.mstrMsg_1
+                If gobjCommDB.FncGET_MSG(21, 21) = True Then
+                    CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
                 CntFP.cntsubFP_Disp(5)
-                objClsCommDB2 = Nothing
             Case 2  'ファイル指定不備
-                Dim objClsCommDB2 As clsCommDB.mclsCommDB
-                objClsCommDB2 = gobjCommDB
-                If objClsCommDB2.FncGET_MSG(23, 23) = True Then
-                    CntFP.mcntFPstrMsg = objClsCommDB2.mstrMsg_1
+                If gobjCommDB.FncGET_MSG(23, 23) = True Then
+                    CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
                 CntFP.cntsubFP_Disp(5)
-                objClsCommDB2 = Nothing
             Case Else   'NG
-                Dim objClsCommDB2 As clsCommDB.mclsCommDB
-                objClsCommDB2 = gobjCommDB
-                If objClsCommDB2.FncGET_MSG(20, 20) = True Then
-                    CntFP.mcntFPstrMsg = objClsCommDB2.mstrMsg_1
+                If gobjCommDB.FncGET_MSG(20, 20) = True Then
+                    CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
                 CntFP.cntsubFP_Disp(5)
-                objClsCommDB2 = Nothing
         End Select
 
         ' Returns 0 only when a file was chosen. The caller's print step depends on this.

@@ -229,12 +229,6 @@ Public Class Rptバイヤー_Out
     End Sub
 
     Private Sub Rptバイヤー_Out_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles MyBase.FetchData
-        Dim k As Integer
-
-        Dim setval(0) As Object
-
-
-        k = 0
 
         If mintI > mintDitailMax - 1 Then
             eArgs.EOF = True
@@ -298,7 +292,6 @@ Public Class Rptバイヤー_Out
 
     Private Sub subHeader編集()
 
-        Dim setval(0) As Object
         Dim intD As Integer
 
 
