@@ -35,18 +35,18 @@ Public Class Frmプリント範囲
         CntFP.mcntFPintF_FUNC(0) = True
 
         '終了
-        CntFP.mcntFPintF_FUNC(1) = True
-        CntFP.mcntFPstrL_NAME(1) = "F" & 1
-        CntFP.mcntFPstrB_NAME(1) = "終了"
-        CntFP.mcntFPcolBColor(1) = Color.LightCoral
-        CntFP.mcntFPcolFColor(1) = Color.Black
+        CntFP.mcntFPintF_FUNC(F終了) = True
+        CntFP.mcntFPstrL_NAME(F終了) = "F" & F終了
+        CntFP.mcntFPstrB_NAME(F終了) = "終了"
+        CntFP.mcntFPcolBColor(F終了) = Color.LightCoral
+        CntFP.mcntFPcolFColor(F終了) = Color.Black
 
         '実行
-        CntFP.mcntFPintF_FUNC(12) = True
-        CntFP.mcntFPstrL_NAME(12) = "F" & 12
-        CntFP.mcntFPstrB_NAME(12) = "実行"
-        CntFP.mcntFPcolBColor(12) = Color.LightSkyBlue
-        CntFP.mcntFPcolFColor(12) = Color.Black
+        CntFP.mcntFPintF_FUNC(F実行) = True
+        CntFP.mcntFPstrL_NAME(F実行) = "F" & F実行
+        CntFP.mcntFPstrB_NAME(F実行) = "実行"
+        CntFP.mcntFPcolBColor(F実行) = Color.LightSkyBlue
+        CntFP.mcntFPcolFColor(F実行) = Color.Black
 
         CntFP.cntsubFP_Disp(1)
 

@@ -50,18 +50,18 @@ Public Class mFrmRptPrint
                 CntFP.mcntFPintF_FUNC(0) = True
 
                 '戻る
-                CntFP.mcntFPintF_FUNC(1) = True
-                CntFP.mcntFPstrL_NAME(1) = "F" & 1
-                CntFP.mcntFPstrB_NAME(1) = "戻る"
-                CntFP.mcntFPcolBColor(1) = Color.LightCoral
-                CntFP.mcntFPcolFColor(1) = Color.Black
+                CntFP.mcntFPintF_FUNC(F終了) = True
+                CntFP.mcntFPstrL_NAME(F終了) = "F" & F終了
+                CntFP.mcntFPstrB_NAME(F終了) = "戻る"
+                CntFP.mcntFPcolBColor(F終了) = Color.LightCoral
+                CntFP.mcntFPcolFColor(F終了) = Color.Black
 
                 '印刷
-                CntFP.mcntFPintF_FUNC(5) = True
-                CntFP.mcntFPstrL_NAME(5) = "F" & 5
-                CntFP.mcntFPstrB_NAME(5) = "印刷"
-                CntFP.mcntFPcolBColor(5) = gcolB表示
-                CntFP.mcntFPcolFColor(5) = gcolF表示
+                CntFP.mcntFPintF_FUNC(F印刷) = True
+                CntFP.mcntFPstrL_NAME(F印刷) = "F" & F印刷
+                CntFP.mcntFPstrB_NAME(F印刷) = "印刷"
+                CntFP.mcntFPcolBColor(F印刷) = gcolB表示
+                CntFP.mcntFPcolFColor(F印刷) = gcolF表示
 
                 CntFP.cntsubFP_Disp(1)
 
